@@ -32,6 +32,11 @@ Friend Module Ui
                     End Sub)
     End Sub
 
+    ''' <summary>Runs body on the windows' thread with soiled window n, fresh.</summary>
+    Friend Sub Run(n As Integer, body As Action(Of Sheet))
+        Run(Sub() body(Sheet.ForWindow(n)))
+    End Sub
+
     ''' <summary>Clicks opener, which shows its soiled window as a dialog; body runs while it is
     ''' shown. The dialog is hidden afterwards if body left it open.</summary>
     Friend Sub WhileOpen(opener As Button, window As Form, body As Action)
