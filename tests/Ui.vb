@@ -10,7 +10,6 @@ Friend Module Ui
         Dim ready As New ManualResetEvent(False)
         Dim owner As New Thread(Sub()
                                     made = New Form()
-                                    made.CreateControl()
                                     Dim handle = made.Handle
                                     ready.Set()
                                     Application.Run()
