@@ -15,6 +15,7 @@ Public Class soiled1
 
     End Sub
     Private Sub soiledclsbtn_Click_1(sender As Object, e As EventArgs) Handles soiledclsbtn.Click
+        SoiledBlockCalc()
         Me.Close()
         ' Recomputes the main form's totals after this window closes.
         Form1.FinalBlockCalc() 'to calculate totals

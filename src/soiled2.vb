@@ -14,6 +14,7 @@ Public Class soiled2
         End If
     End Sub
     Private Sub soiledclsbtn2_Click(sender As Object, e As EventArgs) Handles soiledclsbtn2.Click
+        SoiledTwoBlockCalc()
         Me.Close()
         Form1.FinalBlockCalc()
     End Sub

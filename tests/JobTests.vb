@@ -53,10 +53,11 @@ Public Class JobTests
         Ui.Run(n, Sub(s)
                       s.WhileOpen(Sub()
                                       s.Enter(0, "3")
+                                      Ui.Type(s.Boxes(1), "2")
                                       s.Closer.PerformClick()
                                       Assert.False(s.Window.Visible)
                                   End Sub)
-                      Assert.Equal("6000", s.Shown.Text)
+                      Assert.Equal("7000", s.Shown.Text)
                       s.WhileOpen(Sub() Assert.Equal("3", s.Boxes(0).Text))
                   End Sub)
     End Sub
