@@ -31,7 +31,7 @@ Public Class soiled1
             Me.SelectNextControl(Me.ActiveControl, False, False, True, True)
         End If
     End Sub
-    Public Function SoiledBlockCalc() 'total calc of soiled denom and total soiled value
+    Public Sub SoiledBlockCalc() 'total calc of soiled denom and total soiled value
         If (System.String.IsNullOrEmpty(FNSTB12K.Text)) Then
             FNSL12K.Text = 0
         Else
@@ -90,7 +90,7 @@ Public Class soiled1
         ' Sums the line labels, not the boxes, so it must run after every line above has been
         ' updated.
         FNSLTV1.Text = Val(FNSL12K.Text) + Val(FNSL15H.Text) + Val(FNSL12H.Text) + Val(FNSL11H.Text) + Val(FNSL150.Text) + Val(FNSL120.Text) + Val(FNSL110.Text) + Val(FNSL1COINS.Text)
-    End Function
+    End Sub
     Private Function CalcDenom(denom As Long, notevalue As Long) As Long
         Dim calc As Long
         calc = denom * notevalue

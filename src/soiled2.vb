@@ -34,7 +34,7 @@ Public Class soiled2
     ''' An empty box shows 0 for its line. SelectAll highlights each count so the next digits typed
     ''' replace it.
     ''' </summary>
-    Function SoiledTwoBlockCalc()
+    Sub SoiledTwoBlockCalc()
         If String.IsNullOrEmpty(FNSTB22K.Text) = True Then
             FNSL22K.Text = 0
         Else
@@ -88,7 +88,7 @@ Public Class soiled2
         FNSLTN2.Text = Val(FNSTB25H.Text) + Val(FNSTB250.Text) + Val(FNSTB22K.Text) + Val(FNSTB22H.Text) + Val(FNSTB220.Text) + Val(FNSTB21H.Text) + Val(FNSTB210.Text)
         FNSLTV2.Text = Val(FNSL22K.Text) + Val(FNSL25H.Text) + Val(FNSL22H.Text) + Val(FNSL21H.Text) + Val(FNSL250.Text) + Val(FNSL220.Text) + Val(FNSL210.Text) + Val(FNSL2COINS.Text)
 
-    End Function
+    End Sub
     ''' <summary>
     ''' Long holds the largest typed line, 99,999,999 x 2000, without overflow.
     ''' </summary>
