@@ -91,10 +91,8 @@ Public Class soiled1
         ' updated.
         FNSLTV1.Text = Val(FNSL12K.Text) + Val(FNSL15H.Text) + Val(FNSL12H.Text) + Val(FNSL11H.Text) + Val(FNSL150.Text) + Val(FNSL120.Text) + Val(FNSL110.Text) + Val(FNSL1COINS.Text)
     End Sub
-    Private Function CalcDenom(denom As Long, notevalue As Long) As Long
-        Dim calc As Long
-        calc = denom * notevalue
-        Return calc
+    Private Function CalcDenom(count As Long, notevalue As Long) As Long
+        Return count * notevalue
     End Function
     Private Sub FNSP1RESET_Click(sender As Object, e As EventArgs) Handles FNSP1RESET.Click
         For Each TextBox As Control In SP1.Controls

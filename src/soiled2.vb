@@ -92,9 +92,8 @@ Public Class soiled2
     ''' <summary>
     ''' Long holds the largest typed line, 99,999,999 x 2000, without overflow.
     ''' </summary>
-    Private Function CalcDenom(ByVal denom As Long, ByVal notevalue As Long) As Long
-        CalcDenom = denom * notevalue
-        Return CalcDenom
+    Private Function CalcDenom(ByVal count As Long, ByVal notevalue As Long) As Long
+        Return count * notevalue
     End Function
     Private Sub FNSP2RESET_Click(sender As Object, e As EventArgs) Handles FNSP2RESET.Click
         For Each c As Control In Me.SP2.Controls
