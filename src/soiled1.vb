@@ -14,7 +14,7 @@ Public Class soiled1
         End If
 
     End Sub
-    Private Sub soiledclsbtn_Click_1(sender As Object, e As EventArgs) Handles soiledclsbtn.Click
+    Private Sub soiledclsbtn_Click(sender As Object, e As EventArgs) Handles soiledclsbtn.Click
         SoiledBlockCalc()
         Me.Close()
         ' Recomputes the main form's totals after this window closes.
@@ -95,14 +95,14 @@ Public Class soiled1
         Return count * notevalue
     End Function
     Private Sub FNSP1RESET_Click(sender As Object, e As EventArgs) Handles FNSP1RESET.Click
-        For Each TextBox As Control In SP1.Controls
-            If TypeOf TextBox Is TextBox Then
-                TextBox.Text = 0
+        For Each c As Control In SP1.Controls
+            If TypeOf c Is TextBox Then
+                c.Text = 0
             End If
         Next
-        For Each label As Control In SP1P1.Controls
-            If TypeOf label Is Label Then
-                label.Text = 0
+        For Each c As Control In SP1P1.Controls
+            If TypeOf c Is Label Then
+                c.Text = 0
             End If
         Next
         FNSLTN1.Text = 0
