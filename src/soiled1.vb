@@ -6,8 +6,8 @@ Public Class soiled1
     End Sub
 
     Private Sub Ctrl_KeyPress(sender As Object, e As KeyPressEventArgs) Handles FNSTB15H.KeyPress, FNSTB150.KeyPress, FNSTB120.KeyPress, FNSTB110.KeyPress, FNSTB12K.KeyPress, FNSTB12H.KeyPress, FNSTB1COINS.KeyPress, FNSTB11H.KeyPress 'used for accept numbers only for text box
-        ' 8 is Backspace and 48 to 57 are the digits 0 to 9. Any other typed key is dropped.
-        If Asc(e.KeyChar) <> 8 Then
+        ' Backspace and 48 to 57, the digits 0 to 9, get through. Any other typed key is dropped.
+        If e.KeyChar <> ControlChars.Back Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.Handled = True
             End If

@@ -7,7 +7,7 @@ Public Class soiled2
                  FNSTB22H.KeyPress, FNSTB21H.KeyPress, FNSTB250.KeyPress, FNSTB220.KeyPress, FNSTB210.KeyPress, FNSTB25H.KeyPress, FNSTB2COINS.KeyPress
         ' Only digits and backspace get through; every other typed key is swallowed. With
         ' MaxLength 8, a typed count is at most 99,999,999.
-        If Asc(e.KeyChar) <> 8 Then
+        If e.KeyChar <> ControlChars.Back Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.Handled = True
             End If

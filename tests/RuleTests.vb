@@ -6,7 +6,7 @@ Public Class RuleTests
                       Assert.All(s.Boxes, Sub(b) Assert.True(Ui.Pressed(b, "a"c)))
                       Assert.False(Ui.Pressed(s.Boxes(0), "0"c))
                       Assert.False(Ui.Pressed(s.Boxes(0), "9"c))
-                      Assert.False(Ui.Pressed(s.Boxes(0), ChrW(8)))
+                      Assert.False(Ui.Pressed(s.Boxes(0), ControlChars.Back))
                   End Sub)
     End Sub
 
