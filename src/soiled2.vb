@@ -20,8 +20,8 @@ Public Class soiled2
     End Sub
     Private Sub Ctrl_KeyDown(sender As Object, e As KeyEventArgs) Handles FNSTB22K.KeyDown, FNSTB22H.KeyDown, FNSTB21H.KeyDown,
        FNSTB250.KeyDown, FNSTB220.KeyDown, FNSTB210.KeyDown, FNSTB25H.KeyDown, FNSTB2COINS.KeyDown
-        ' Totals are recalculated before focus moves, so they include the field just edited. Wrap
-        ' is on, so Down on the coins box returns to the 2000 box.
+        ' Totals are recalculated before focus moves, so they include the field just edited. Down
+        ' on the coins box moves on to the close button, which follows it in tab order.
         If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Return Then
             SoiledTwoBlockCalc()
             Me.SelectNextControl(Me.ActiveControl, True, False, True, True)
